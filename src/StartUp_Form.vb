@@ -87,6 +87,8 @@ Public Class StartUp_Form
         Restart_Command.Checked = False
         LogOff_Command.Checked = False
         Hibernate_Command.Checked = False
+        Registry_Restart_Command.Checked = False
+        Force_Shutdown_Command.Checked = False
  
     End Sub
 
