@@ -106,6 +106,7 @@ Public Class StartUp_Form
             Dim myhttpWebResponse As HttpWebResponse = myWebRequest.GetResponse()
             Dim myWebSource As New StreamReader(myhttpWebResponse.GetResponseStream())
             Dim myPageHTML As String = myWebSource.ReadToEnd()
+            myWebSource.Close()
             OnlineVersion = myPageHTML
             MyVersion = Application.ProductVersion
             ' This is a substring test. Any occurrence of the running ProductVersion anywhere in
@@ -142,6 +143,7 @@ Public Class StartUp_Form
             Dim myhttpWebResponse As HttpWebResponse = myWebRequest.GetResponse()
             Dim myWebSource As New StreamReader(myhttpWebResponse.GetResponseStream())
             Dim myPageHTML As String = myWebSource.ReadToEnd()
+            myWebSource.Close()
             OnlineVersion = myPageHTML
             MyVersion = Application.ProductVersion
             If OnlineVersion.Contains(MyVersion) Then
