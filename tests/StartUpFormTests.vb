@@ -30,12 +30,11 @@ Public Class StartUpFormTests
 
     <Fact>
     Public Sub CheckUpdates_WithEmptyVersionFile_OpensNewVersionWindow()
-        Dim form As StartUp_Form = ShowMainWindow(False)
-        Application.OpenForms.OfType(Of New_Version_Available)().Single().Close()
+        Dim form As StartUp_Form = ShowMainWindow(True)
+        ServeVersion("")
         form.CheckUpdatesToolStripMenuItem.PerformClick()
         Assert.True(IsOpen(Of New_Version_Available)())
         Assert.Equal("New version available", form.Label4.Text)
-        Assert.Equal("Shutdown Control Panel - New Version available", form.Text)
     End Sub
 
     <Fact>

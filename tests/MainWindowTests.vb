@@ -40,16 +40,20 @@ Public MustInherit Class MainWindowTests
         File.Delete(ShutdownLog)
     End Sub
 
+    Protected Shared Sub ServeVersion(ByVal text As String)
+        File.WriteAllText(VersionFile, text)
+    End Sub
+
     ''' <summary>Shows a new main window; its update check reads the version that its label shows, or an empty file.</summary>
-    Protected Function ShowMainWindow(ByVal latest As Boolean) As StartUp_Form
+    Protected Shared Function ShowMainWindow(ByVal latest As Boolean) As StartUp_Form
         Dim form As New StartUp_Form()
-        File.WriteAllText(VersionFile, If(latest, form.Label5.Text, ""))
+        ServeVersion(If(latest, form.Label5.Text, ""))
         form.Show()
         Return form
     End Function
 
     ''' <summary>The stand-in's log, once it holds count lines or 5 seconds have passed (Shell returns at once).</summary>
-    Protected Function Recorded(ByVal count As Integer) As String()
+    Protected Shared Function Recorded(ByVal count As Integer) As String()
         Dim lines As String() = {}
         For i As Integer = 1 To 50
             If File.Exists(ShutdownLog) Then lines = File.ReadAllLines(ShutdownLog)
