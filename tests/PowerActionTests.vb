@@ -33,7 +33,7 @@ Public Class PowerActionTests
         Dim form As StartUp_Form = ShowMainWindow(True)
         form.Force_Shutdown_Command.Checked = True
         form.RunCommand_Button.PerformClick()
-        Recorded(1)
+        Recorded(1) ' waits for -f, so that the log holds Run before Abord
         form.Abord_Command_Button.PerformClick()
         Assert.Equal({"-f", "-a"}, Recorded(2))
         Assert.Equal("No Running Commands ...", form.Label3.Text)
