@@ -102,12 +102,18 @@ Public Class StartUp_Form
             Dim OnlineVersion As String
             ' This request runs on the UI thread inside Load, so the form does not appear until
             ' the response has been read.
-            Dim myWebRequest As HttpWebRequest = HttpWebRequest.Create("http://software.example/programs/shutdown_c_panel/new_version/version.txt")
-            Dim myhttpWebResponse As HttpWebResponse = myWebRequest.GetResponse()
-            Dim myWebSource As New StreamReader(myhttpWebResponse.GetResponseStream())
-            Dim myPageHTML As String = myWebSource.ReadToEnd()
-            myWebSource.Close()
-            OnlineVersion = myPageHTML
+            Try
+                Dim myWebRequest As HttpWebRequest = HttpWebRequest.Create("http://software.example/programs/shutdown_c_panel/new_version/version.txt")
+                Dim myhttpWebResponse As HttpWebResponse = myWebRequest.GetResponse()
+                Dim myWebSource As New StreamReader(myhttpWebResponse.GetResponseStream())
+                Dim myPageHTML As String = myWebSource.ReadToEnd()
+                myWebSource.Close()
+                OnlineVersion = myPageHTML
+            Catch ex As WebException
+                Label4.Text = "Update check failed!"
+                Me.Text = "Shutdown Control Panel"
+                Exit Sub
+            End Try
             MyVersion = Application.ProductVersion
             ' This is a substring test. Any occurrence of the running ProductVersion anywhere in
             ' the downloaded text counts as up to date. Text that does not contain it, including
@@ -139,12 +145,17 @@ Public Class StartUp_Form
         If My.Computer.Network.IsAvailable Then
             Dim MyVersion As String
             Dim OnlineVersion As String
-            Dim myWebRequest As HttpWebRequest = HttpWebRequest.Create("http://software.example/programs/shutdown_c_panel/new_version/version.txt")
-            Dim myhttpWebResponse As HttpWebResponse = myWebRequest.GetResponse()
-            Dim myWebSource As New StreamReader(myhttpWebResponse.GetResponseStream())
-            Dim myPageHTML As String = myWebSource.ReadToEnd()
-            myWebSource.Close()
-            OnlineVersion = myPageHTML
+            Try
+                Dim myWebRequest As HttpWebRequest = HttpWebRequest.Create("http://software.example/programs/shutdown_c_panel/new_version/version.txt")
+                Dim myhttpWebResponse As HttpWebResponse = myWebRequest.GetResponse()
+                Dim myWebSource As New StreamReader(myhttpWebResponse.GetResponseStream())
+                Dim myPageHTML As String = myWebSource.ReadToEnd()
+                myWebSource.Close()
+                OnlineVersion = myPageHTML
+            Catch ex As WebException
+                MessageBox.Show("The update server could not be reached. Please retry checking for updates later!", "Quaverex Updater v1.0beta (BelviLin)", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             MyVersion = Application.ProductVersion
             If OnlineVersion.Contains(MyVersion) Then
                 Label4.Text = "Running latest version"

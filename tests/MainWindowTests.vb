@@ -40,8 +40,9 @@ Public MustInherit Class MainWindowTests
         File.Delete(ShutdownLog)
     End Sub
 
+    ''' <summary>Serves text as the version file, or no file (404) for Nothing.</summary>
     Protected Shared Sub ServeVersion(ByVal text As String)
-        File.WriteAllText(VersionFile, text)
+        If text Is Nothing Then File.Delete(VersionFile) Else File.WriteAllText(VersionFile, text)
     End Sub
 
     ''' <summary>Shows a new main window; its update check reads the version that its label shows, or an empty file.</summary>

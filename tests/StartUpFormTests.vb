@@ -18,6 +18,23 @@ Public Class StartUpFormTests
     End Sub
 
     <Fact>
+    Public Sub Start_WithoutVersionFile_OpensAndSaysCheckFailed()
+        Dim form As New StartUp_Form()
+        ServeVersion(Nothing)
+        form.Show()
+        Assert.Equal("Update check failed!", form.Label4.Text)
+        Assert.Equal("Shutdown Control Panel", form.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CheckUpdates_WithoutVersionFile_SaysServerNotReached()
+        Dim form As StartUp_Form = ShowMainWindow(True)
+        ServeVersion(Nothing)
+        Assert.Equal({"Quaverex Updater v1.0beta (BelviLin)", "The update server could not be reached. Please retry checking for updates later!"},
+                     MessageBoxOf(Sub() form.CheckUpdatesToolStripMenuItem.PerformClick()))
+    End Sub
+
+    <Fact>
     Public Sub CheckUpdates_WithLatestVersion_SaysNoUpdatesEachTime()
         ' Under Mono an unclosed response keeps its connection, and only two are allowed: the third check
         ' in a row answers only if each check closes its response.
