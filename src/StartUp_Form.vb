@@ -63,11 +63,11 @@ Public Class StartUp_Form
         End If
 
         If Force_Shutdown_Command.Checked = True Then
-            Shell("shutdown -f", AppWinStyle.MinimizedFocus)
+            Shell("shutdown -l -f", AppWinStyle.MinimizedFocus)
             Abord_Command_Button.Enabled = True
             RunCommand_Button.Enabled = False
             Label3.ForeColor = Color.Maroon
-            Label3.Text = "Forcing Shutdown, Please wait..."
+            Label3.Text = "Forcing Log Off, Please wait..."
 
         End If
 
