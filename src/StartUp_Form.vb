@@ -115,10 +115,9 @@ Public Class StartUp_Form
                 Exit Sub
             End Try
             MyVersion = Application.ProductVersion
-            ' This is a substring test. Any occurrence of the running ProductVersion anywhere in
-            ' the downloaded text counts as up to date. Text that does not contain it, including
-            ' an empty file, counts as a newer version.
-            If OnlineVersion.Contains(MyVersion) Then
+            ' The downloaded text, trimmed, must be the running ProductVersion to count as up to
+            ' date. Any other text, including an empty file, counts as a newer version.
+            If OnlineVersion.Trim() = MyVersion Then
                 Label4.Text = "Running latest version"
                 Label4.ForeColor = Color.Black
                 Me.Text = "Shutdown Control Panel"
@@ -157,7 +156,7 @@ Public Class StartUp_Form
                 Exit Sub
             End Try
             MyVersion = Application.ProductVersion
-            If OnlineVersion.Contains(MyVersion) Then
+            If OnlineVersion.Trim() = MyVersion Then
                 Label4.Text = "Running latest version"
                 Label4.ForeColor = Color.Black
                 MessageBox.Show("No new updates available for download", "Quaverex Updater v1.0beta (BelviLin)", MessageBoxButtons.OK, MessageBoxIcon.Information)
