@@ -19,11 +19,11 @@ Partial Class faq
         Me.TextBox1.Size = New System.Drawing.Size(400, 250)
         Me.TextBox1.TabIndex = 0
         Me.TextBox1.Text = "What does each option run?" & vbCrLf & _
-            "Run hands the checked option to the Windows shutdown command: Shutdown runs shutdown -s, Hibernate shutdown -h, Log Off shutdown -l, Restart shutdown -r, Registry Restart shutdown -g and Force Log Off shutdown -f." & vbCrLf & vbCrLf & _
+            "Run hands the checked option to the Windows shutdown command: Shutdown runs shutdown -s, Hibernate shutdown -h, Log Off shutdown -l, Restart shutdown -r, Registry Restart shutdown -g and Force Log Off shutdown -l -f." & vbCrLf & vbCrLf & _
             "What does Abord do?" & vbCrLf & _
             "It runs shutdown -a, which cancels only a countdown that is still pending. It then enables Run again and clears the options." & vbCrLf & vbCrLf & _
             "What does the update check compare?" & vbCrLf & _
-            "At start and from Program > Check Updates, the version file on the Example Software site is read: if it holds the running program's version, you run the latest version; otherwise a new version is reported."
+            "At start and from Program > Check Updates, the version file on the Example Software site is read: if it is the running program's version, you run the latest version; otherwise a new version is reported."
         '
         'faq
         '
