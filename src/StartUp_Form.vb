@@ -13,7 +13,7 @@ Public Class StartUp_Form
     ''' and at most one command runs. With none checked, nothing runs and both buttons stay as they
     ''' were.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunCommand_Button.Click
+    Private Sub RunCommand_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunCommand_Button.Click
 
         If Shutdown_Command.Checked = True Then
             ' Shell starts shutdown.exe and returns at once, so Abord is enabled while the
@@ -76,7 +76,7 @@ Public Class StartUp_Form
     ''' shutdown -a only cancels a countdown that is still pending. Once it has passed, nothing is
     ''' left to abort, yet the buttons and label are reset anyway.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Abord_Command_Button.Click
+    Private Sub Abord_Command_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Abord_Command_Button.Click
 
         Shell("shutdown -a", AppWinStyle.MinimizedFocus)
         Abord_Command_Button.Enabled = False
