@@ -41,7 +41,7 @@ Partial Class StartUp_Form
         Me.OvalShape2 = New Microsoft.VisualBasic.PowerPacks.OvalShape()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.MainMenu = New System.Windows.Forms.MenuStrip()
-        Me.FdToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProgramMenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CheckUpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -261,19 +261,19 @@ Partial Class StartUp_Form
         '
         'MainMenu
         '
-        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FdToolStripMenuItem, Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProgramMenuToolStripMenuItem, Me.AboutToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MainMenu.Location = New System.Drawing.Point(0, 0)
         Me.MainMenu.Name = "MainMenu"
         Me.MainMenu.Size = New System.Drawing.Size(547, 24)
         Me.MainMenu.TabIndex = 4
         Me.MainMenu.Text = "Menu"
         '
-        'FdToolStripMenuItem
+        'ProgramMenuToolStripMenuItem
         '
-        Me.FdToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CheckUpdatesToolStripMenuItem, Me.ToolStripSeparator1})
-        Me.FdToolStripMenuItem.Name = "FdToolStripMenuItem"
-        Me.FdToolStripMenuItem.Size = New System.Drawing.Size(65, 20)
-        Me.FdToolStripMenuItem.Text = "Program"
+        Me.ProgramMenuToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CheckUpdatesToolStripMenuItem, Me.ToolStripSeparator1})
+        Me.ProgramMenuToolStripMenuItem.Name = "ProgramMenuToolStripMenuItem"
+        Me.ProgramMenuToolStripMenuItem.Size = New System.Drawing.Size(65, 20)
+        Me.ProgramMenuToolStripMenuItem.Text = "Program"
         '
         'CheckUpdatesToolStripMenuItem
         '
@@ -413,7 +413,7 @@ End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
-    Friend WithEvents FdToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProgramMenuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CheckUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
