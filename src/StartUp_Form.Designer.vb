@@ -24,7 +24,7 @@ Partial Class StartUp_Form
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(StartUp_Form))
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.Force_Shutdown_Command = New System.Windows.Forms.RadioButton()
+        Me.Force_LogOff_Command = New System.Windows.Forms.RadioButton()
         Me.Registry_Restart_Command = New System.Windows.Forms.RadioButton()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
@@ -66,7 +66,7 @@ Partial Class StartUp_Form
         '
         Me.Panel1.BackColor = System.Drawing.Color.Gainsboro
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel1.Controls.Add(Me.Force_Shutdown_Command)
+        Me.Panel1.Controls.Add(Me.Force_LogOff_Command)
         Me.Panel1.Controls.Add(Me.Registry_Restart_Command)
         Me.Panel1.Controls.Add(Me.PictureBox2)
         Me.Panel1.Controls.Add(Me.PictureBox1)
@@ -84,16 +84,16 @@ Partial Class StartUp_Form
         Me.Panel1.Size = New System.Drawing.Size(523, 159)
         Me.Panel1.TabIndex = 2
         '
-        'Force_Shutdown_Command
+        'Force_LogOff_Command
         '
-        Me.Force_Shutdown_Command.AutoSize = true
-        Me.Force_Shutdown_Command.Location = New System.Drawing.Point(261, 40)
-        Me.Force_Shutdown_Command.Name = "Force_Shutdown_Command"
-        Me.Force_Shutdown_Command.Size = New System.Drawing.Size(95, 17)
-        Me.Force_Shutdown_Command.TabIndex = 13
-        Me.Force_Shutdown_Command.TabStop = true
-        Me.Force_Shutdown_Command.Text = "Force Log Off"
-        Me.Force_Shutdown_Command.UseVisualStyleBackColor = true
+        Me.Force_LogOff_Command.AutoSize = true
+        Me.Force_LogOff_Command.Location = New System.Drawing.Point(261, 40)
+        Me.Force_LogOff_Command.Name = "Force_LogOff_Command"
+        Me.Force_LogOff_Command.Size = New System.Drawing.Size(95, 17)
+        Me.Force_LogOff_Command.TabIndex = 13
+        Me.Force_LogOff_Command.TabStop = true
+        Me.Force_LogOff_Command.Text = "Force Log Off"
+        Me.Force_LogOff_Command.UseVisualStyleBackColor = true
         '
         'Registry_Restart_Command
         '
@@ -438,7 +438,7 @@ End Sub
     Friend WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
     Friend WithEvents OvalShape3 As Microsoft.VisualBasic.PowerPacks.OvalShape
     Friend WithEvents OvalShape2 As Microsoft.VisualBasic.PowerPacks.OvalShape
-    Friend WithEvents Force_Shutdown_Command As System.Windows.Forms.RadioButton
+    Friend WithEvents Force_LogOff_Command As System.Windows.Forms.RadioButton
     Friend WithEvents Registry_Restart_Command As System.Windows.Forms.RadioButton
 
 End Class

@@ -62,7 +62,7 @@ Public Class StartUp_Form
 
         End If
 
-        If Force_Shutdown_Command.Checked = True Then
+        If Force_LogOff_Command.Checked = True Then
             Shell("shutdown -l -f", AppWinStyle.MinimizedFocus)
             Abord_Command_Button.Enabled = True
             RunCommand_Button.Enabled = False
@@ -88,7 +88,7 @@ Public Class StartUp_Form
         LogOff_Command.Checked = False
         Hibernate_Command.Checked = False
         Registry_Restart_Command.Checked = False
-        Force_Shutdown_Command.Checked = False
+        Force_LogOff_Command.Checked = False
  
     End Sub
 

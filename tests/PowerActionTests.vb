@@ -7,7 +7,7 @@ Public Class PowerActionTests
     <InlineData("LogOff_Command", "-l", "Logging off from user account ... ")>
     <InlineData("Restart_Command", "-r", "Restarting your PC ...")>
     <InlineData("Registry_Restart_Command", "-g", "In order to reboot registry, PC will restart too.")>
-    <InlineData("Force_Shutdown_Command", "-l -f", "Forcing Log Off, Please wait...")>
+    <InlineData("Force_LogOff_Command", "-l -f", "Forcing Log Off, Please wait...")>
     Public Sub Run_HandsTheCheckedOptionToShutdown(ByVal optionName As String, ByVal args As String, ByVal status As String)
         Dim form As StartUp_Form = ShowMainWindow(True)
         CType(form.Panel1.Controls(optionName), RadioButton).Checked = True
@@ -31,7 +31,7 @@ Public Class PowerActionTests
     <Fact>
     Public Sub Abord_AfterRun_CancelsAndClearsEveryOption()
         Dim form As StartUp_Form = ShowMainWindow(True)
-        form.Force_Shutdown_Command.Checked = True
+        form.Force_LogOff_Command.Checked = True
         form.RunCommand_Button.PerformClick()
         Recorded(1) ' waits for -l -f, so that the log holds Run before Abord
         form.Abord_Command_Button.PerformClick()
