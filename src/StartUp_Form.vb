@@ -106,9 +106,8 @@ Public Class StartUp_Form
                 Dim myWebRequest As HttpWebRequest = HttpWebRequest.Create("http://software.example/programs/shutdown_c_panel/new_version/version.txt")
                 Dim myhttpWebResponse As HttpWebResponse = myWebRequest.GetResponse()
                 Dim myWebSource As New StreamReader(myhttpWebResponse.GetResponseStream())
-                Dim myPageHTML As String = myWebSource.ReadToEnd()
+                OnlineVersion = myWebSource.ReadToEnd()
                 myWebSource.Close()
-                OnlineVersion = myPageHTML
             Catch ex As WebException
                 Label4.Text = "Update check failed!"
                 Me.Text = "Shutdown Control Panel"
@@ -148,9 +147,8 @@ Public Class StartUp_Form
                 Dim myWebRequest As HttpWebRequest = HttpWebRequest.Create("http://software.example/programs/shutdown_c_panel/new_version/version.txt")
                 Dim myhttpWebResponse As HttpWebResponse = myWebRequest.GetResponse()
                 Dim myWebSource As New StreamReader(myhttpWebResponse.GetResponseStream())
-                Dim myPageHTML As String = myWebSource.ReadToEnd()
+                OnlineVersion = myWebSource.ReadToEnd()
                 myWebSource.Close()
-                OnlineVersion = myPageHTML
             Catch ex As WebException
                 MessageBox.Show("The update server could not be reached. Please retry checking for updates later!", "Quaverex Updater v1.0beta (BelviLin)", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
